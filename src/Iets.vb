@@ -15,8 +15,8 @@ Public Class Iets
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
 
         ProgressBar1.Value += 1
-        ' Stopping at 100 keeps the next tick from pushing Value past the bar's maximum.
-        If ProgressBar1.Value = 100 Then
+        ' Stopping here keeps the next tick from pushing Value past the bar's maximum.
+        If ProgressBar1.Value = ProgressBar1.Maximum Then
             Label2.Show()
             Timer1.Stop()
         End If
@@ -27,8 +27,8 @@ Public Class Iets
 
         ' The +1 keeps the interval at least 1 ms, the lowest a Timer accepts. Slider 10 gives 1
         ' ms, 5 gives 51 and 0 gives 101.
-        Timer1.Interval = (10 - TrackBar1.Value) * 10 + 1
-        Timer2.Interval = (10 - TrackBar1.Value) * 10 + 1
+        Timer1.Interval = (TrackBar1.Maximum - TrackBar1.Value) * 10 + 1
+        Timer2.Interval = (TrackBar1.Maximum - TrackBar1.Value) * 10 + 1
 
     End Sub
 
@@ -46,7 +46,7 @@ Public Class Iets
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
 
         ProgressBar2.Value += 1
-        If ProgressBar2.Value = 100 Then
+        If ProgressBar2.Value = ProgressBar2.Maximum Then
             Label2.Show()
             Timer2.Stop()
         End If
